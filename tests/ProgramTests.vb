@@ -2,7 +2,7 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub StartShowsTheCoverAndSavesSettingsWhenTheWindowCloses()
-        Dim shown, returned, saved As Boolean
+        Dim shown, saved As Boolean
         Dim failure As Exception = Nothing
         Dim program As New Thread(
             Sub()
@@ -18,7 +18,6 @@ Public Class ProgramTests
                         End Sub
                     AddHandler Application.Idle, closeWhenShown
                     GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
-                    returned = True
                 Catch ex As Exception
                     failure = ex
                 End Try
@@ -28,7 +27,6 @@ Public Class ProgramTests
         Assert.True(program.Join(60000), "the program did not end when its window closed")
         Assert.Null(failure)
         Assert.True(shown, "the main window did not show the cover picture")
-        Assert.True(returned)
         Assert.True(saved, "My.Settings was not saved at shutdown")
     End Sub
 
